@@ -5,6 +5,7 @@ Public Class Form1Tests
 
     Private ReadOnly form As New Form1
     Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "cow ide " + Guid.NewGuid().ToString())).FullName
+    Private ReadOnly interpreter As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "cowscriptw.exe")
 
     Public Sub New()
         form.Show()
@@ -55,7 +56,6 @@ Public Class Form1Tests
 
     <Fact>
     Sub BrowsePutsTheChosenInterpreterIntoThePathField()
-        Dim interpreter As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "cowscriptw.exe")
         form.searchForCowscriptw.FileName = interpreter
         ClickAndAnswer(form.Button1, True)
         Assert.Equal(interpreter, form.cowscriptwPath.Text)
@@ -107,7 +107,7 @@ Public Class Form1Tests
     <Fact>
     Sub RunSavesTheScriptAndStartsTheInterpreterOnIt()
         Dim script As String = Path.Combine(dir, "run me.cow")
-        form.cowscriptwPath.Text = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "cowscriptw.exe")
+        form.cowscriptwPath.Text = interpreter
         form.RichTextBox1.Text = "moo" + vbLf + "moo moo" + vbLf + "MOO"
         form.saveFile.FileName = script
         ClickAndAnswer(form.ToolStripButton1, True)
@@ -123,7 +123,7 @@ Public Class Form1Tests
     <Fact>
     Sub CancelledDialogsChangeNothing()
         Dim script As String = Path.Combine(dir, "cancelled.cow")
-        form.cowscriptwPath.Text = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "cowscriptw.exe")
+        form.cowscriptwPath.Text = interpreter
         form.RichTextBox1.Text = "moo"
         form.searchForCowscriptw.FileName = Path.Combine(dir, "cowscriptw.exe")
         form.openFile.FileName = Path.Combine(dir, "other.cow")
@@ -135,7 +135,7 @@ Public Class Form1Tests
             Assert.NotNull(ClickAndAnswer(button, False))
         Next
         Threading.Thread.Sleep(2000)
-        Assert.Equal(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "cowscriptw.exe"), form.cowscriptwPath.Text)
+        Assert.Equal(interpreter, form.cowscriptwPath.Text)
         Assert.Equal("moo", form.RichTextBox1.Text)
         Assert.Equal(before.Size, form.RichTextBox1.Font.Size)
         Assert.Equal({"other.cow"}, Directory.GetFiles(dir).Select(Function(f) Path.GetFileName(f)))
