@@ -38,7 +38,11 @@ Public Class Form1
             IO.File.WriteAllText(saveFile.FileName, RichTextBox1.Text)
             ' Both paths are wrapped in quotes so that spaces in them stay within one argument.
             ' Shell starts the interpreter and returns without waiting for it.
-            Shell("""" + cowscriptwPath.Text + """ """ + saveFile.FileName + """")
+            Try
+                Shell("""" + cowscriptwPath.Text + """ """ + saveFile.FileName + """")
+            Catch ex As IO.FileNotFoundException
+                MsgBox("cowscriptw.exe not found: " + cowscriptwPath.Text)
+            End Try
         End If
     End Sub
 

@@ -15,14 +15,14 @@ Public Class Form1Tests
         form.Dispose()
     End Sub
 
-    ' Clicks the button and answers the dialog it opens with OK (its AcceptButton) or Cancel.
+    ' Clicks the button and answers each dialog it opens with OK (its AcceptButton) or Cancel; returns the last.
     Private Function ClickAndAnswer(button As Object, accept As Boolean) As Form
         Dim dialog As Form = Nothing
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
-                                   dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
-                                   If dialog Is Nothing Then Return
-                                   t.Stop()
+                                   Dim found As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f IsNot dialog)
+                                   If found Is Nothing Then Return
+                                   dialog = found
                                    Dim answer As IButtonControl = If(accept, dialog.AcceptButton, dialog.CancelButton)
                                    answer.PerformClick()
                                End Sub
@@ -107,9 +107,14 @@ Public Class Form1Tests
     <Fact>
     Sub RunSavesTheScriptAndStartsTheInterpreterOnIt()
         Dim script As String = Path.Combine(dir, "run me.cow")
-        form.cowscriptwPath.Text = interpreter
         form.RichTextBox1.Text = "moo" + vbLf + "moo moo" + vbLf + "MOO"
         form.saveFile.FileName = script
+        ' Before an interpreter is chosen, Run saves the script and says that none was found.
+        Dim box As Form = ClickAndAnswer(form.ToolStripButton1, True)
+        Assert.Equal("cowscriptw.exe not found: ", box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+        Assert.Equal(form.RichTextBox1.Text, File.ReadAllText(script))
+        File.Delete(script)
+        form.cowscriptwPath.Text = interpreter
         ClickAndAnswer(form.ToolStripButton1, True)
         Dim waited As Integer = 0
         Do Until File.Exists(script + ".out") OrElse waited > 30000
