@@ -32,6 +32,11 @@ Public Class Form1Tests
         Return dialog
     End Function
 
+    ' Mono's message box keeps its text in a private field.
+    Private Function MessageText(box As Form) As String
+        Return box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+    End Function
+
     <Fact>
     Sub StartOpensForm1WithToolbarPathFieldAndEditor()
         Dim main As Form1 = Nothing
@@ -92,8 +97,7 @@ Public Class Form1Tests
     <Fact>
     Sub HelpShowsItsMessage()
         Dim box As Form = ClickAndAnswer(form.HilfeToolStripButton, True)
-        ' Mono's message box keeps its text in a private field.
-        Assert.Equal("No Help Avaible", box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+        Assert.Equal("No Help Avaible", MessageText(box))
     End Sub
 
     <Fact>
@@ -111,7 +115,7 @@ Public Class Form1Tests
         form.saveFile.FileName = script
         ' Before an interpreter is chosen, Run saves the script and says that none was found.
         Dim box As Form = ClickAndAnswer(form.ToolStripButton1, True)
-        Assert.Equal("cowscriptw.exe not found: ", box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+        Assert.Equal("cowscriptw.exe not found: ", MessageText(box))
         Assert.Equal(form.RichTextBox1.Text, File.ReadAllText(script))
         File.Delete(script)
         form.cowscriptwPath.Text = interpreter
