@@ -47,8 +47,8 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
-        If (font.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-            RichTextBox1.Font = font.Font
+        If (fontDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+            RichTextBox1.Font = fontDialog.Font
         End If
     End Sub
 End Class

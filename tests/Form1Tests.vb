@@ -102,7 +102,7 @@ Public Class Form1Tests
 
     <Fact>
     Sub FontBecomesTheEditorFont()
-        form.font.Font = New Drawing.Font(Drawing.FontFamily.GenericMonospace, 14)
+        form.fontDialog.Font = New Drawing.Font(Drawing.FontFamily.GenericMonospace, 14)
         ClickAndAnswer(form.ToolStripButton2, True)
         Assert.Equal(14, form.RichTextBox1.Font.Size)
         Assert.Equal(Drawing.FontFamily.GenericMonospace.Name, form.RichTextBox1.Font.FontFamily.Name)
@@ -139,7 +139,7 @@ Public Class Form1Tests
         File.WriteAllText(form.openFile.FileName, "other")
         form.saveFile.FileName = script
         Dim before As Drawing.Font = form.RichTextBox1.Font
-        form.font.Font = New Drawing.Font(before.FontFamily, before.Size + 5)
+        form.fontDialog.Font = New Drawing.Font(before.FontFamily, before.Size + 5)
         For Each button As Object In {form.Button1, form.ÖffnenToolStripButton, form.SpeichernToolStripButton, form.ToolStripButton1, form.ToolStripButton2}
             Assert.NotNull(ClickAndAnswer(button, False))
         Next
