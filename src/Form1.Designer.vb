@@ -25,7 +25,7 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.cowscriptwPath = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.BrowseButton = New System.Windows.Forms.Button()
         Me.searchForCowscriptw = New System.Windows.Forms.OpenFileDialog()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
@@ -37,9 +37,9 @@ Partial Class Form1
         Me.NeuToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.ÖffnenToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.SpeichernToolStripButton = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
+        Me.RunToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.HilfeToolStripButton = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
+        Me.FontToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.fontDialog = New System.Windows.Forms.FontDialog()
         Me.Panel1.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
@@ -61,14 +61,14 @@ Partial Class Form1
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "cowscriptw.exe PATH: "
         '
-        'Button1
+        'BrowseButton
         '
-        Me.Button1.Location = New System.Drawing.Point(715, 10)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 2
-        Me.Button1.Text = "Browse"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.BrowseButton.Location = New System.Drawing.Point(715, 10)
+        Me.BrowseButton.Name = "BrowseButton"
+        Me.BrowseButton.Size = New System.Drawing.Size(75, 23)
+        Me.BrowseButton.TabIndex = 2
+        Me.BrowseButton.Text = "Browse"
+        Me.BrowseButton.UseVisualStyleBackColor = True
         '
         'searchForCowscriptw
         '
@@ -90,7 +90,7 @@ Partial Class Form1
         '
         Me.Panel1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Panel1.Controls.Add(Me.Button1)
+        Me.Panel1.Controls.Add(Me.BrowseButton)
         Me.Panel1.Controls.Add(Me.Label1)
         Me.Panel1.Location = New System.Drawing.Point(-2, 32)
         Me.Panel1.Name = "Panel1"
@@ -99,7 +99,7 @@ Partial Class Form1
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NeuToolStripButton, Me.ÖffnenToolStripButton, Me.SpeichernToolStripButton, Me.ToolStripSeparator1, Me.ToolStripButton1, Me.toolStripSeparator, Me.HilfeToolStripButton, Me.ToolStripButton2})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NeuToolStripButton, Me.ÖffnenToolStripButton, Me.SpeichernToolStripButton, Me.ToolStripSeparator1, Me.RunToolStripButton, Me.toolStripSeparator, Me.HilfeToolStripButton, Me.FontToolStripButton})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(800, 25)
@@ -153,14 +153,14 @@ Partial Class Form1
         Me.SpeichernToolStripButton.Size = New System.Drawing.Size(23, 22)
         Me.SpeichernToolStripButton.Text = "&Speichern"
         '
-        'ToolStripButton1
+        'RunToolStripButton
         '
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton1.Image = My.Resources.Resources.run
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton1.Text = "Run"
+        Me.RunToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.RunToolStripButton.Image = My.Resources.Resources.run
+        Me.RunToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.RunToolStripButton.Name = "RunToolStripButton"
+        Me.RunToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.RunToolStripButton.Text = "Run"
         '
         'HilfeToolStripButton
         '
@@ -171,14 +171,14 @@ Partial Class Form1
         Me.HilfeToolStripButton.Size = New System.Drawing.Size(23, 22)
         Me.HilfeToolStripButton.Text = "Hi&lfe"
         '
-        'ToolStripButton2
+        'FontToolStripButton
         '
-        Me.ToolStripButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton2.Image = My.Resources.Resources.font
-        Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton2.Name = "ToolStripButton2"
-        Me.ToolStripButton2.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton2.Text = "ToolStripButton2"
+        Me.FontToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.FontToolStripButton.Image = My.Resources.Resources.font
+        Me.FontToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.FontToolStripButton.Name = "FontToolStripButton"
+        Me.FontToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.FontToolStripButton.Text = "ToolStripButton2"
         '
         'fontDialog
         '
@@ -205,7 +205,7 @@ Partial Class Form1
     End Sub
     Friend WithEvents cowscriptwPath As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents BrowseButton As System.Windows.Forms.Button
     Friend WithEvents searchForCowscriptw As System.Windows.Forms.OpenFileDialog
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
@@ -218,8 +218,8 @@ Partial Class Form1
     Friend WithEvents openFile As System.Windows.Forms.OpenFileDialog
     Friend WithEvents saveFile As System.Windows.Forms.SaveFileDialog
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RunToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FontToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents fontDialog As System.Windows.Forms.FontDialog
 
 End Class

@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub BrowseButton_Click(sender As Object, e As EventArgs) Handles BrowseButton.Click
         If (searchForCowscriptw.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             cowscriptwPath.Text = searchForCowscriptw.FileName
         End If
@@ -31,7 +31,7 @@ Public Class Form1
         MsgBox("No Help Avaible")
     End Sub
 
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
+    Private Sub RunToolStripButton_Click(sender As Object, e As EventArgs) Handles RunToolStripButton.Click
         ' The interpreter reads the saved file, not the editor text, so the script is written
         ' first. Cancelling the dialog means nothing is run.
         If (saveFile.ShowDialog() = Windows.Forms.DialogResult.OK) Then
@@ -46,7 +46,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
+    Private Sub FontToolStripButton_Click(sender As Object, e As EventArgs) Handles FontToolStripButton.Click
         If (fontDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             RichTextBox1.Font = fontDialog.Font
         End If

@@ -47,7 +47,7 @@ Public Class Form1Tests
                                    main = Application.OpenForms.OfType(Of Form1).FirstOrDefault(Function(f) f IsNot form)
                                    If main Is Nothing Then Return
                                    t.Stop()
-                                   shown = main.Visible AndAlso main.ToolStrip1.Visible AndAlso main.cowscriptwPath.Visible AndAlso main.Button1.Visible AndAlso main.RichTextBox1.Visible
+                                   shown = main.Visible AndAlso main.ToolStrip1.Visible AndAlso main.cowscriptwPath.Visible AndAlso main.BrowseButton.Visible AndAlso main.RichTextBox1.Visible
                                    items = main.ToolStrip1.Items.Count
                                    main.Close()
                                End Sub
@@ -62,7 +62,7 @@ Public Class Form1Tests
     <Fact>
     Sub BrowsePutsTheChosenInterpreterIntoThePathField()
         form.searchForCowscriptw.FileName = interpreter
-        ClickAndAnswer(form.Button1, True)
+        ClickAndAnswer(form.BrowseButton, True)
         Assert.Equal(interpreter, form.cowscriptwPath.Text)
     End Sub
 
@@ -103,7 +103,7 @@ Public Class Form1Tests
     <Fact>
     Sub FontBecomesTheEditorFont()
         form.fontDialog.Font = New Drawing.Font(Drawing.FontFamily.GenericMonospace, 14)
-        ClickAndAnswer(form.ToolStripButton2, True)
+        ClickAndAnswer(form.FontToolStripButton, True)
         Assert.Equal(14, form.RichTextBox1.Font.Size)
         Assert.Equal(Drawing.FontFamily.GenericMonospace.Name, form.RichTextBox1.Font.FontFamily.Name)
     End Sub
@@ -114,12 +114,12 @@ Public Class Form1Tests
         form.RichTextBox1.Text = "moo" + vbLf + "moo moo" + vbLf + "MOO"
         form.saveFile.FileName = script
         ' Before an interpreter is chosen, Run saves the script and says that none was found.
-        Dim box As Form = ClickAndAnswer(form.ToolStripButton1, True)
+        Dim box As Form = ClickAndAnswer(form.RunToolStripButton, True)
         Assert.Equal("cowscriptw.exe not found: ", MessageText(box))
         Assert.Equal(form.RichTextBox1.Text, File.ReadAllText(script))
         File.Delete(script)
         form.cowscriptwPath.Text = interpreter
-        ClickAndAnswer(form.ToolStripButton1, True)
+        ClickAndAnswer(form.RunToolStripButton, True)
         Dim waited As Integer = 0
         Do Until File.Exists(script + ".out") OrElse waited > 30000
             Threading.Thread.Sleep(200)
@@ -140,7 +140,7 @@ Public Class Form1Tests
         form.saveFile.FileName = script
         Dim before As Drawing.Font = form.RichTextBox1.Font
         form.fontDialog.Font = New Drawing.Font(before.FontFamily, before.Size + 5)
-        For Each button As Object In {form.Button1, form.ÖffnenToolStripButton, form.SpeichernToolStripButton, form.ToolStripButton1, form.ToolStripButton2}
+        For Each button As Object In {form.BrowseButton, form.ÖffnenToolStripButton, form.SpeichernToolStripButton, form.RunToolStripButton, form.FontToolStripButton}
             Assert.NotNull(ClickAndAnswer(button, False))
         Next
         Threading.Thread.Sleep(2000)
