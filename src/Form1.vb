@@ -14,15 +14,13 @@ Public Class Form1
     End Sub
 
     Private Sub ÖffnenToolStripButton_Click(sender As Object, e As EventArgs) Handles ÖffnenToolStripButton.Click
-        Dim content As String
         If (openFile.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-            content = IO.File.ReadAllText(openFile.FileName)
-            RichTextBox1.Text = content
+            RichTextBox1.Text = IO.File.ReadAllText(openFile.FileName)
         End If
     End Sub
 
     Private Sub SpeichernToolStripButton_Click(sender As Object, e As EventArgs) Handles SpeichernToolStripButton.Click
-    If (saveFile.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+        If (saveFile.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             IO.File.WriteAllText(saveFile.FileName, RichTextBox1.Text)
         End If
     End Sub
